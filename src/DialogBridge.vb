@@ -60,10 +60,10 @@ Public Class DialogBridge
         lblBridge2.ForeColor = Color.White
     End Sub
 
-    Private Sub txtLyrics_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLyrics.KeyDown
-        ' Every key press, of any key, adds one space, so in the monospaced boxes the chord line
-        ' grows in step with the lyric line.
-        txtChords.AppendText(" ")
+    Private Sub txtLyrics_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLyrics.KeyPress
+        ' Every typed character adds one space, so in the monospaced boxes the chord line grows in
+        ' step with the lyric line. Shift, Backspace, Delete and the arrow keys type none.
+        If Not Char.IsControl(e.KeyChar) Then txtChords.AppendText(" ")
     End Sub
 
     Private Sub txtChords_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChords.GotFocus

@@ -64,12 +64,12 @@ Public Class DialogChorus
     End Sub
 
     ''' <summary>
-    ''' Every key press in the lyrics box, including Backspace and the arrow keys, adds one space to
-    ''' the chord line. The chord line only grows and is never trimmed, so chords can be typed above
-    ''' the lyric in the same monospaced font.
+    ''' Every character typed in the lyrics box adds one space to the chord line; Shift, Backspace,
+    ''' Delete and the arrow keys type none. The chord line only grows and is never trimmed, so
+    ''' chords can be typed above the lyric in the same monospaced font.
     ''' </summary>
-    Private Sub txtLyrics_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLyrics.KeyDown
-        txtChords.AppendText(" ")
+    Private Sub txtLyrics_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLyrics.KeyPress
+        If Not Char.IsControl(e.KeyChar) Then txtChords.AppendText(" ")
 
     End Sub
 

@@ -84,11 +84,11 @@ Public Class DialogVerse
         lblV4.ForeColor = Color.White
     End Sub
 
-    Private Sub txtLyrics_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLyrics.KeyDown
-        ' Every key press in the lyrics box adds one space to the chord line, whatever the key, so
-        ' a chord typed at the end sits over the next lyric character. Keys that add no character
-        ' still add a space.
-        txtChords.AppendText(" ")
+    Private Sub txtLyrics_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLyrics.KeyPress
+        ' Every character typed in the lyrics box adds one space to the chord line, so a chord
+        ' typed at the end sits over the next lyric character. Keys that type no character, such
+        ' as Shift, Backspace, Delete and the arrows, add no space.
+        If Not Char.IsControl(e.KeyChar) Then txtChords.AppendText(" ")
     End Sub
 
     Private Sub txtChords_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChords.GotFocus

@@ -112,11 +112,16 @@ Public Class ElvaNexTests
         Dim lyrics = Find(Of TextBox)(dialog, "txtLyrics")
 
         chords.Text = "G"
-        Raise(lyrics, "OnKeyDown", New KeyEventArgs(Keys.A))
+        ' Shift+A, then Backspace and Left, with the events that the keyboard raises for them.
+        Raise(lyrics, "OnKeyDown", New KeyEventArgs(Keys.ShiftKey Or Keys.Shift))
+        Raise(lyrics, "OnKeyDown", New KeyEventArgs(Keys.A Or Keys.Shift))
+        Raise(lyrics, "OnKeyPress", New KeyPressEventArgs("A"c))
+        Raise(lyrics, "OnKeyDown", New KeyEventArgs(Keys.Back))
+        Raise(lyrics, "OnKeyPress", New KeyPressEventArgs(ChrW(8)))
         Raise(lyrics, "OnKeyDown", New KeyEventArgs(Keys.Left))
-        Assert.Equal("G  ", chords.Text)
+        Assert.Equal("G ", chords.Text)
 
-        chords.SelectionStart = 3
+        chords.SelectionStart = 2
         Raise(chords, "OnGotFocus", EventArgs.Empty)
         Assert.Equal(0, chords.SelectionStart)
     End Sub
